@@ -1,0 +1,54 @@
+Partial Class frmSudoku
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtH3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtH0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtH7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtH4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtH1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtH8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtH5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtH2 As System.Windows.Forms.TextBox
+    Friend WithEvents B As System.Windows.Forms.GroupBox
+    Friend WithEvents txtMessage As System.Windows.Forms.TextBox
+    Friend WithEvents btnLoadPuzzle As System.Windows.Forms.Button
+    Friend WithEvents btnFirstPass As System.Windows.Forms.Button
+    Friend WithEvents btnSecondPass As System.Windows.Forms.Button
+    Friend WithEvents btnHard As System.Windows.Forms.Button
+    Friend WithEvents btnClearPuzzle As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents btnThirdPass As System.Windows.Forms.Button
+    Friend WithEvents btnLoadModeratePuzzle As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents btnLoadEasyPuzzle As System.Windows.Forms.Button
+    Friend WithEvents cboPuzzleNames As System.Windows.Forms.ComboBox
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents btnFifthPass As System.Windows.Forms.Button
+    Friend WithEvents btnFourthPass As System.Windows.Forms.Button
+    Friend WithEvents btnCheckSolution As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents btnSixthPass As System.Windows.Forms.Button
+    Friend WithEvents btnSavePuzzle As System.Windows.Forms.Button
+    Friend WithEvents txtNewPuzzle As System.Windows.Forms.TextBox
+    Friend WithEvents btnRetrieveScreen As System.Windows.Forms.Button
+    Friend WithEvents btnRetrievePuzzle As System.Windows.Forms.Button
+    Friend WithEvents radTrain As System.Windows.Forms.RadioButton
+    Friend WithEvents radPlay As System.Windows.Forms.RadioButton
+    Friend WithEvents btnSeventhPass As System.Windows.Forms.Button
+    Friend WithEvents txtG6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtG3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtG0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtG7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtG4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtG1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtG5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtG2 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxG As System.Windows.Forms.GroupBox
+    Friend WithEvents txtG8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD4 As System.Windows.Forms.TextBox
+End Class

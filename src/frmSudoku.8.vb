@@ -1,0 +1,202 @@
+Imports VB = Microsoft.VisualBasic
+Imports System.Globalization.CultureInfo
+
+Partial Public Class frmSudoku
+    Inherits System.Windows.Forms.Form
+
+#Region "Screen Creation Sub"
+    ''' <summary>
+    ''' Fills all 81 cells with a fixed layout, one 3×3 box at a time, each box left to right then
+    ''' top to bottom. intA to intI take the boxes in reading order. Each box array is indexed (row
+    ''' Mod 3) * 3 + column Mod 3, so intE(5) pairs with intJ(4, 5).
+    ''' </summary>
+    Private Sub CreateImpossible()
+        ' Both fields are set once before the first cell, so all 81 calls below run while they
+        ' hold white and "W".
+        objNewColor = Color.White
+        strColorCode = "W"
+
+        ' UpdateScreen gets the 1-based number row * 9 + column + 1 of the intJ cell filled just
+        ' before it, so intJ(1, 0) goes with 10 and intJ(8, 8) with 81. Keep both in step when
+        ' editing a line. Digits go in as strings, and each box holds 1 to 9 once.
+        Call CellInputs("9", intA(0), intJ(0, 0))
+        Call UpdateScreen(1)
+        Call CellInputs("6", intA(1), intJ(0, 1))
+        Call UpdateScreen(2)
+        Call CellInputs("3", intA(2), intJ(0, 2))
+        Call UpdateScreen(3)
+        Call CellInputs("1", intA(3), intJ(1, 0))
+        Call UpdateScreen(10)
+        Call CellInputs("2", intA(4), intJ(1, 1))
+        Call UpdateScreen(11)
+        Call CellInputs("7", intA(5), intJ(1, 2))
+        Call UpdateScreen(12)
+        Call CellInputs("4", intA(6), intJ(2, 0))
+        Call UpdateScreen(19)
+        Call CellInputs("8", intA(7), intJ(2, 1))
+        Call UpdateScreen(20)
+        Call CellInputs("5", intA(8), intJ(2, 2))
+        Call UpdateScreen(21)
+
+        ' The top-middle box covers columns 3 to 5, so its cell numbers step by 9 per row: 4, 13,
+        ' 22.
+        Call CellInputs("5", intB(0), intJ(0, 3))
+        Call UpdateScreen(4)
+        Call CellInputs("4", intB(1), intJ(0, 4))
+        Call UpdateScreen(5)
+        Call CellInputs("1", intB(2), intJ(0, 5))
+        Call UpdateScreen(6)
+        Call CellInputs("3", intB(3), intJ(1, 3))
+        Call UpdateScreen(13)
+        Call CellInputs("9", intB(4), intJ(1, 4))
+        Call UpdateScreen(14)
+        Call CellInputs("8", intB(5), intJ(1, 5))
+        Call UpdateScreen(15)
+        Call CellInputs("7", intB(6), intJ(2, 3))
+        Call UpdateScreen(22)
+        Call CellInputs("2", intB(7), intJ(2, 4))
+        Call UpdateScreen(23)
+        Call CellInputs("6", intB(8), intJ(2, 5))
+        Call UpdateScreen(24)
+
+        Call CellInputs("2", intC(0), intJ(0, 6))
+        Call UpdateScreen(7)
+        Call CellInputs("7", intC(1), intJ(0, 7))
+        Call UpdateScreen(8)
+        Call CellInputs("8", intC(2), intJ(0, 8))
+        Call UpdateScreen(9)
+        Call CellInputs("5", intC(3), intJ(1, 6))
+        Call UpdateScreen(16)
+        Call CellInputs("6", intC(4), intJ(1, 7))
+        Call UpdateScreen(17)
+        Call CellInputs("4", intC(5), intJ(1, 8))
+        Call UpdateScreen(18)
+        Call CellInputs("9", intC(6), intJ(2, 6))
+        Call UpdateScreen(25)
+        Call CellInputs("3", intC(7), intJ(2, 7))
+        Call UpdateScreen(26)
+        Call CellInputs("1", intC(8), intJ(2, 8))
+        Call UpdateScreen(27)
+
+        ' The second band of boxes starts at row 3, whose first cell number is 3 * 9 + 1 = 28.
+        Call CellInputs("7", intD(0), intJ(3, 0))
+        Call UpdateScreen(28)
+        Call CellInputs("5", intD(1), intJ(3, 1))
+        Call UpdateScreen(29)
+        Call CellInputs("2", intD(2), intJ(3, 2))
+        Call UpdateScreen(30)
+        Call CellInputs("3", intD(3), intJ(4, 0))
+        Call UpdateScreen(37)
+        Call CellInputs("9", intD(4), intJ(4, 1))
+        Call UpdateScreen(38)
+        Call CellInputs("4", intD(5), intJ(4, 2))
+        Call UpdateScreen(39)
+        Call CellInputs("8", intD(6), intJ(5, 0))
+        Call UpdateScreen(46)
+        Call CellInputs("1", intD(7), intJ(5, 1))
+        Call UpdateScreen(47)
+        Call CellInputs("6", intD(8), intJ(5, 2))
+        Call UpdateScreen(48)
+
+        Call CellInputs("6", intE(0), intJ(3, 3))
+        Call UpdateScreen(31)
+        Call CellInputs("1", intE(1), intJ(3, 4))
+        Call UpdateScreen(32)
+        Call CellInputs("9", intE(2), intJ(3, 5))
+        Call UpdateScreen(33)
+        Call CellInputs("2", intE(3), intJ(4, 3))
+        Call UpdateScreen(40)
+        Call CellInputs("8", intE(4), intJ(4, 4))
+        Call UpdateScreen(41)
+        Call CellInputs("7", intE(5), intJ(4, 5))
+        Call UpdateScreen(42)
+        Call CellInputs("4", intE(6), intJ(5, 3))
+        Call UpdateScreen(49)
+        Call CellInputs("3", intE(7), intJ(5, 4))
+        Call UpdateScreen(50)
+        Call CellInputs("5", intE(8), intJ(5, 5))
+        Call UpdateScreen(51)
+
+        Call CellInputs("8", intF(0), intJ(3, 6))
+        Call UpdateScreen(34)
+        Call CellInputs("4", intF(1), intJ(3, 7))
+        Call UpdateScreen(35)
+        Call CellInputs("3", intF(2), intJ(3, 8))
+        Call UpdateScreen(36)
+        Call CellInputs("6", intF(3), intJ(4, 6))
+        Call UpdateScreen(43)
+        Call CellInputs("1", intF(4), intJ(4, 7))
+        Call UpdateScreen(44)
+        Call CellInputs("5", intF(5), intJ(4, 8))
+        Call UpdateScreen(45)
+        Call CellInputs("7", intF(6), intJ(5, 6))
+        Call UpdateScreen(52)
+        Call CellInputs("2", intF(7), intJ(5, 7))
+        Call UpdateScreen(53)
+        Call CellInputs("9", intF(8), intJ(5, 8))
+        Call UpdateScreen(54)
+
+        Call CellInputs("5", intG(0), intJ(6, 0))
+        Call UpdateScreen(55)
+        Call CellInputs("7", intG(1), intJ(6, 1))
+        Call UpdateScreen(56)
+        Call CellInputs("8", intG(2), intJ(6, 2))
+        Call UpdateScreen(57)
+        Call CellInputs("6", intG(3), intJ(7, 0))
+        Call UpdateScreen(64)
+        Call CellInputs("3", intG(4), intJ(7, 1))
+        Call UpdateScreen(65)
+        Call CellInputs("1", intG(5), intJ(7, 2))
+        Call UpdateScreen(66)
+        Call CellInputs("2", intG(6), intJ(8, 0))
+        Call UpdateScreen(73)
+        Call CellInputs("4", intG(7), intJ(8, 1))
+        Call UpdateScreen(74)
+        Call CellInputs("9", intG(8), intJ(8, 2))
+        Call UpdateScreen(75)
+
+        Call CellInputs("1", intH(0), intJ(6, 3))
+        Call UpdateScreen(58)
+        Call CellInputs("6", intH(1), intJ(6, 4))
+        Call UpdateScreen(59)
+        Call CellInputs("4", intH(2), intJ(6, 5))
+        Call UpdateScreen(60)
+        Call CellInputs("9", intH(3), intJ(7, 3))
+        Call UpdateScreen(67)
+        Call CellInputs("5", intH(4), intJ(7, 4))
+        Call UpdateScreen(68)
+        Call CellInputs("2", intH(5), intJ(7, 5))
+        Call UpdateScreen(69)
+        Call CellInputs("8", intH(6), intJ(8, 3))
+        Call UpdateScreen(76)
+        Call CellInputs("7", intH(7), intJ(8, 4))
+        Call UpdateScreen(77)
+        Call CellInputs("3", intH(8), intJ(8, 5))
+        Call UpdateScreen(78)
+
+        Call CellInputs("3", intI(0), intJ(6, 6))
+        Call UpdateScreen(61)
+        Call CellInputs("9", intI(1), intJ(6, 7))
+        Call UpdateScreen(62)
+        Call CellInputs("2", intI(2), intJ(6, 8))
+        Call UpdateScreen(63)
+        Call CellInputs("4", intI(3), intJ(7, 6))
+        Call UpdateScreen(70)
+        Call CellInputs("8", intI(4), intJ(7, 7))
+        Call UpdateScreen(71)
+        Call CellInputs("7", intI(5), intJ(7, 8))
+        Call UpdateScreen(72)
+        Call CellInputs("1", intI(6), intJ(8, 6))
+        Call UpdateScreen(79)
+        Call CellInputs("5", intI(7), intJ(8, 7))
+        Call UpdateScreen(80)
+        Call CellInputs("6", intI(8), intJ(8, 8))
+        Call UpdateScreen(81)
+
+
+    End Sub
+
+#End Region
+
+
+End Class

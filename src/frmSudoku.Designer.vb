@@ -1,0 +1,55 @@
+Partial Public Class frmSudoku
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtC7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtF6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtF3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtF0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtF7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtF4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtF1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtF8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtF5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtF2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtE6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtE3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtE0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtE7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtE4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtE1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtE8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtE5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtE2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtI6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtI3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtI0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtI7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtI4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtI1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtI8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtI5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtI2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtH6 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,217 @@
+Partial Public Class frmSudoku
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Being a field, this reader and any file it has open stay alive across calls until it is
+    ''' closed.
+    ''' </summary>
+    Dim datPuzzleRead As System.IO.StreamReader     'reads puzzle solution file into array
+
+    'Syntax to create an instance of the forms
+
+    Dim FirstPassForm As New frm1stPass
+    ''' <summary>
+    ''' These initializers, FirstPassForm through FeatureOffForm, run when frmSudoku is constructed,
+    ''' before the body of New. Each pass form is created once per main form, and every use through
+    ''' its field reaches that same instance.
+    ''' </summary>
+    Dim SecondPassForm As New frm2ndPass
+    Dim ThirdPassForm As New frm3rdPass
+    Dim FourthPassForm As New frm4thPass
+    Dim FifthPassForm As New frm5thPass
+    Dim SixthPassForm As New frm6thPass
+    Dim SeventhPassForm As New frm7thPass
+    Dim FourthSecretForm As New frm4thSecret
+    Dim EighthSecretForm As New frm8thSecret
+    Dim NinthPassForm As New frm9thPass
+    Dim TenthPassForm As New frm10thPass
+    Dim FeatureOffForm As New frmFeatureOff
+
+    ''' <summary>
+    ''' In Visual Basic the bound is the highest index, not the count. Each of these arrays holds
+    ''' nine elements, 0 through 8, and an index of 9 throws IndexOutOfRangeException.
+    ''' </summary>
+    Dim intA(8) As Integer                              'array declarations
+    Dim intB(8) As Integer
+    Dim intC(8) As Integer
+    Dim intD(8) As Integer
+    Dim intE(8) As Integer
+    Dim intF(8) As Integer
+    Dim intG(8) As Integer
+    Dim intH(8) As Integer
+    Dim intI(8) As Integer
+    Dim intArray(8) As Integer
+    ''' <summary>
+    ''' Each (8, 8) array runs 0 to 8 in both dimensions, giving 9 by 9 = 81 elements, one for each
+    ''' position of a 9 by 9 grid.
+    ''' </summary>
+    Dim intLastCell(8, 8) As Integer
+    Dim intJ(8, 8) As Integer
+    Dim intK(8, 8) As Integer
+    Dim objBackColorArray(8, 8) As Object
+    Dim intSavedArray(8, 8) As Integer
+    ''' <summary>
+    ''' The upper bound 9 gives ten elements, 0 through 9, so a digit 1 to 9 can index this array
+    ''' without subtracting one.
+    ''' </summary>
+    Dim intCellDigitsArray(9) As Integer            'holds all candidate digits for a single cell
+    ''' <summary>
+    ''' The first dimension runs 0 to 2, giving 3 by 61 = 183 elements in all.
+    ''' </summary>
+    Dim intLetter(2, 60) As Integer             'account for 61 columns 0 through 60
+    Dim intRenderedDigits(8) As Integer         'holds the candidate digits that have been rendered
+    ''' <summary>
+    ''' The bounds 9, 8, 8 give 10 by 9 by 9 = 810 elements. The first index runs 0 to 9, so a digit
+    ''' 1 to 9 fits there directly while the other two stay within 0 to 8.
+    ''' </summary>
+    Dim intDigitArray(9, 8, 8) As Integer      'ex: value '7' is stored in this puzzle: 1=row 0, col 3; 2=row 5, col 4; etc. then max. value will be 2
+    ''' <summary>
+    ''' Like intTwoCnt below, this array has ten elements, 0 through 9, so a digit 1 to 9 indexes it
+    ''' directly.
+    ''' </summary>
+    Dim intCellSave(9) As Integer          'holds the number of occurrences in a specific cell for a specific digit throughout one pass
+    Dim intTwoCnt(9) As Integer
+    Dim intCntSave As Integer
+    Dim intX As Integer
+    Dim intY As Integer
+    Dim intZ As Integer
+    ''' <summary>
+    ''' One Random is kept per form because Random objects created close together with the default
+    ''' seed can start from the same clock value and repeat the same sequence. Every draw should
+    ''' come from this object.
+    ''' </summary>
+    Dim rnd As New Random()     'Do this initialization only once.
+    Dim intRandom1 As Integer
+    Dim intRandom2 As Integer
+    ''' <summary>
+    ''' This flag is an Integer, so 0 means off. If a Boolean is ever assigned, Visual Basic
+    ''' converts True to -1, not 1, so tests should compare against 0.
+    ''' </summary>
+    Dim intColorRedFlag As Integer = 0      'vs False
+    Dim intCntrnd As Integer
+    Dim intCnt As Integer = 0
+    Dim intRow As Integer = 0       '(to identify a single cell in the puzzle physically) (not always the same as the value in DigitArray()) (same as sub A6)
+    Dim intCol As Integer = 0       '(to identify a single cell in the puzzle physically) (not always the same as the value in DigitArray()) (same as sub A6)
+    Dim intRowA As Integer = 0      '(needed to complete match) (same as sub A6)
+    Dim intColA As Integer = 0      '(needed to complete match) (same as sub A6)
+    Dim intRowB As Integer = 0      '(needed in matching just one cell)(same as sub A7)
+    Dim intColB As Integer = 0      '(needed in matching just one cell)(same as sub A7)
+    Dim intFirstTime As Integer = 0
+    Dim intNumBlanks As Integer = 0             'to keep track of # of blank cells found
+    Dim intTestDigit As Integer
+    Dim intTrialNumber As Integer
+    Dim intReverseNumber As Integer
+    Dim intArrayElement As Integer
+    Dim intNum As Integer
+    Dim intColStart As Integer
+    Dim intRowStart As Integer
+    Dim intCellStart As Integer
+    Dim intCellLocation As Integer
+    Dim intCellCount As Integer
+    Dim intCheckCount As Integer
+    Dim intMultiArrayCount As Integer
+    Dim intBox As Integer
+    Dim intBoxRow As Integer
+    Dim intBoxCol As Integer
+
+    'following three variables hold the addition of entire columns (0 to 8) of digits and equate those sums to their equivalent letters
+    '(used with chart that defines what letters are equivalent to what sums)
+    Dim intValue As Integer
+    Dim intArrayValue As Integer
+    Dim intSum As Integer
+
+    Dim intTestNumbers As Integer           'count of how many numbers have been matched
+    ''' <summary>
+    ''' Typed As Object, this flag accepts any value. A Boolean or number stored here is boxed, and
+    ''' comparisons on it depend on run-time conversion.
+    ''' </summary>
+    Dim intNumberMatch As Object             'flag which indicates a match has been made
+    Dim strColorCode As String           'holds which color code is being processed as led from a value in intTemp()
+    Dim objForeColor As Object
+    Dim objNewColor As Object
+    ''' <summary>
+    ''' This flag is typed As Object as well, so its tests also rely on run-time conversion of
+    ''' whatever value was stored.
+    ''' </summary>
+    Dim objPuzzleRetrieved As Object         'Flag to identify if the puzzle retrieval has been requested.<vbcrlf> if so, skip through the random puzzle code and go directly to the file #1 load,<vbcrlf> else ignore.
+    Dim int1stDigit As Integer          'holds the sum of all digits in each with "3" to 9 correlated to values found in IntCellDigits1
+    Dim int2ndDigit As Integer          'holds the sum of all digits in each with "3" to 9 correlated to values found in IntCellDigits1
+    Dim int3rdDigit As Integer          'holds the sum of all digits in each with "3" to 9 correlated to values found in IntCellDigits1
+    Dim int4thDigit As Integer          'holds the sum of all digits in each with "3" to 9 correlated to values found in IntCellDigits1
+    Dim int5thDigit As Integer           'holds the sum of all digits in each with "3" to 9 correlated to values found in IntCellDigits1
+    Dim int6thDigit As Integer          'holds the sum of all digits in each with "3" to 9 correlated to values found in IntCellDigits1
+    Dim int7thDigit As Integer          'holds the sum of all digits in each with "3" to 9 correlated to values found in IntCellDigits1
+    Dim int8thDigit As Integer          'holds the sum of all digits in each with "3" to 9 correlated to values found in IntCellDigits1
+    Dim int9thDigit As Integer          'holds the sum of all digits in each with "3" to 9 correlated to values found in IntCellDigits1
+    Dim intCellDigits As Integer        'holds the number of times a specific digit "1" to 9 is found in a single cell
+    Dim intFirstDigit As Integer        'digit search values which starts with "0" through "9" each a single digit.
+    Dim intSecondDigit As Integer       'digit search values which starts with "0" through "9" each a single digit.
+    Dim intThirdDigit As Integer        'digit search values which starts with "0" through "9" each a single digit.
+    Dim intFourthDigit As Integer       'digit search values which starts with "0" through "9" each a single digit.
+    Dim intFifthDigit As Integer        'digit search values which starts with "0" through "9" each a single digit.
+    Dim intSixthDigit As Integer        'digit search values which starts with "0" through "9" each a single digit.
+    Dim intSeventhDigit As Integer      'digit search values which starts with "0" through "9" each a single digit.
+    Dim intEighthDigit As Integer       'digit search values which starts with "0" through "9" each a single digit.
+    Dim int1stCandidate As Integer = 0
+    Dim int2ndCandidate As Integer = 0
+    Dim int3rdCandidate As Integer = 0
+    Dim int4thCandidate As Integer = 0
+    Dim int5thCandidate As Integer = 0
+    Dim int6thCandidate As Integer = 0
+    Dim int7thCandidate As Integer = 0
+    Dim int8thCandidate As Integer = 0
+    Dim intFirstNumber As Integer       '1st test in sorting the series of array values are greater than 9 when added and need special treatment
+    Dim intSecondNumber As Integer      '2nd test in sorting the series of array values are greater than 9 when added and need special treatment
+    Dim intThirdNumber As Integer       '3rd test in sorting the series of array values are greater than 9 when added and need special treatment
+    Dim intArraySelect As Integer
+    Dim strCurrentDirectory As String
+    Dim strPuzzleName As String
+    Dim strPuzzleSolution As String
+    ''' <summary>
+    ''' The default Option Compare Binary is case-sensitive, so a test against "off" does not match
+    ''' "Off" or "OFF".
+    ''' </summary>
+    Dim strListMultipleDigits As String = "off"
+    Dim strMessage As String
+
+    Private components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' With WithEvents, Handles clauses follow whatever object the field holds. Assigning a
+    ''' different control to one of these fields moves its handlers to the new control.
+    ''' </summary>
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnExit As System.Windows.Forms.Button
+    Friend WithEvents txtC0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC1 As System.Windows.Forms.TextBox
+
+    ''' <summary>
+    ''' InitializeComponent must run before anything touches a control. Until it does, every
+    ''' WithEvents field below is Nothing.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Only when disposing is True are managed members released. During finalization the
+        ' container may already have been finalized, and components stays Nothing if nothing
+        ' assigns it.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        ' The base Form is disposed last, so its window handle and child controls are released
+        ' after the container.
+        MyBase.Dispose(disposing)
+    End Sub
+End Class
