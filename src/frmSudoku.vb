@@ -214,4 +214,124 @@ Partial Public Class frmSudoku
         ' after the container.
         MyBase.Dispose(disposing)
     End Sub
+    ''' <summary>
+    ''' Turns a cell's text into its number (blank is 0; several digits such as 357 list the cell's
+    ''' possible digits) and stores it in the cell's box slot, its grid cell and intTestNumbers.
+    ''' </summary>
+    Private Sub CellInputs(ByVal strCellText As String, ByRef intBoxSlot As Integer, ByRef intGridCell As Integer)
+        intTestNumbers = Val(strCellText)
+        intBoxSlot = intTestNumbers
+        intGridCell = intTestNumbers
+    End Sub
+    Private Sub txtA0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA0.TextChanged
+        CellInputs(txtA0.Text, intA(0), intJ(0, 0))
+    End Sub
+    Private Sub txtA1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA1.TextChanged
+        CellInputs(txtA1.Text, intA(1), intJ(0, 1))
+    End Sub
+    Private Sub txtA2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA2.TextChanged
+        CellInputs(txtA2.Text, intA(2), intJ(0, 2))
+    End Sub
+    Private Sub txtA3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA3.TextChanged
+        CellInputs(txtA3.Text, intA(3), intJ(1, 0))
+    End Sub
+    Private Sub txtA4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA4.TextChanged
+        CellInputs(txtA4.Text, intA(4), intJ(1, 1))
+    End Sub
+    Private Sub txtA5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA5.TextChanged
+        CellInputs(txtA5.Text, intA(5), intJ(1, 2))
+    End Sub
+    Private Sub txtA6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA6.TextChanged
+        CellInputs(txtA6.Text, intA(6), intJ(2, 0))
+    End Sub
+    Private Sub txtA7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA7.TextChanged
+        CellInputs(txtA7.Text, intA(7), intJ(2, 1))
+    End Sub
+    Private Sub txtA8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA8.TextChanged
+        CellInputs(txtA8.Text, intA(8), intJ(2, 2))
+    End Sub
+    Private Sub txtB0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB0.TextChanged
+        CellInputs(txtB0.Text, intB(0), intJ(0, 3))
+    End Sub
+    Private Sub txtB1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB1.TextChanged
+        CellInputs(txtB1.Text, intB(1), intJ(0, 4))
+    End Sub
+    Private Sub txtB2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB2.TextChanged
+        CellInputs(txtB2.Text, intB(2), intJ(0, 5))
+    End Sub
+    Private Sub txtB3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB3.TextChanged
+        CellInputs(txtB3.Text, intB(3), intJ(1, 3))
+    End Sub
+    Private Sub txtB4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB4.TextChanged
+        CellInputs(txtB4.Text, intB(4), intJ(1, 4))
+    End Sub
+    Private Sub txtB5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB5.TextChanged
+        CellInputs(txtB5.Text, intB(5), intJ(1, 5))
+    End Sub
+    Private Sub txtB6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB6.TextChanged
+        CellInputs(txtB6.Text, intB(6), intJ(2, 3))
+    End Sub
+    Private Sub txtB7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB7.TextChanged
+        CellInputs(txtB7.Text, intB(7), intJ(2, 4))
+    End Sub
+    Private Sub txtB8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB8.TextChanged
+        CellInputs(txtB8.Text, intB(8), intJ(2, 5))
+    End Sub
+    Private Sub txtC0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC0.TextChanged
+        CellInputs(txtC0.Text, intC(0), intJ(0, 6))
+    End Sub
+    Private Sub txtC1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC1.TextChanged
+        CellInputs(txtC1.Text, intC(1), intJ(0, 7))
+    End Sub
+    Private Sub txtC2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC2.TextChanged
+        CellInputs(txtC2.Text, intC(2), intJ(0, 8))
+    End Sub
+    Private Sub txtC3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC3.TextChanged
+        CellInputs(txtC3.Text, intC(3), intJ(1, 6))
+    End Sub
+    Private Sub txtC4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC4.TextChanged
+        CellInputs(txtC4.Text, intC(4), intJ(1, 7))
+    End Sub
+    Private Sub txtC5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC5.TextChanged
+        CellInputs(txtC5.Text, intC(5), intJ(1, 8))
+    End Sub
+    Private Sub txtC6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC6.TextChanged
+        CellInputs(txtC6.Text, intC(6), intJ(2, 6))
+    End Sub
+    Private Sub txtC7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC7.TextChanged
+        CellInputs(txtC7.Text, intC(7), intJ(2, 7))
+    End Sub
+    Private Sub txtC8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC8.TextChanged
+        CellInputs(txtC8.Text, intC(8), intJ(2, 8))
+    End Sub
+    Private Sub txtD0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD0.TextChanged
+        CellInputs(txtD0.Text, intD(0), intJ(3, 0))
+    End Sub
+    Private Sub txtD1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD1.TextChanged
+        CellInputs(txtD1.Text, intD(1), intJ(3, 1))
+    End Sub
+    Private Sub txtD2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD2.TextChanged
+        CellInputs(txtD2.Text, intD(2), intJ(3, 2))
+    End Sub
+    Private Sub txtD3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD3.TextChanged
+        CellInputs(txtD3.Text, intD(3), intJ(4, 0))
+    End Sub
+    Private Sub txtD4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD4.TextChanged
+        CellInputs(txtD4.Text, intD(4), intJ(4, 1))
+    End Sub
+    Private Sub txtD5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD5.TextChanged
+        CellInputs(txtD5.Text, intD(5), intJ(4, 2))
+    End Sub
+    Private Sub txtD6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD6.TextChanged
+        CellInputs(txtD6.Text, intD(6), intJ(5, 0))
+    End Sub
+    Private Sub txtD7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD7.TextChanged
+        CellInputs(txtD7.Text, intD(7), intJ(5, 1))
+    End Sub
+    Private Sub txtD8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD8.TextChanged
+        CellInputs(txtD8.Text, intD(8), intJ(5, 2))
+    End Sub
+    Private Sub txtE0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtE0.TextChanged
+        CellInputs(txtE0.Text, intE(0), intJ(3, 3))
+    End Sub
 End Class
