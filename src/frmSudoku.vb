@@ -215,6 +215,370 @@ Partial Public Class frmSudoku
         MyBase.Dispose(disposing)
     End Sub
     ''' <summary>
+    ''' Set while button 9 tries a digit: WriteCell then changes only intJ, which intSavedArray
+    ''' restores, so the trials are not shown.
+    ''' </summary>
+    Dim blnTrialOnly As Boolean = False
+    Dim intPassChanges As Integer          'cells changed by the current click of a solve button
+
+    Private Sub btnFirstPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirstPass.Click
+        If radTrain.Checked Then
+            FirstPassForm.ShowDialog()
+            Exit Sub
+        End If
+        Dim intUnit, intDigit, intCell, intFound, intCount As Integer
+        intPassChanges = 0
+        'a digit that a box lacks goes where only one open cell's row and column lack it too
+        For intUnit = 18 To 26
+            For intDigit = 1 To 9
+                If Not UnitHolds(intUnit, intDigit) Then
+                    intCount = 0
+                    For Each intCell In UnitCells(intUnit)
+                        If (CellNumber(intCell) = 0 Or CellNumber(intCell) > 9) _
+                        And Not UnitHolds(intCell \ 9, intDigit) _
+                        And Not UnitHolds(9 + intCell Mod 9, intDigit) Then
+                            intCount += 1
+                            intFound = intCell
+                        End If
+                    Next
+                    If intCount = 1 Then WriteCell(intFound, intDigit, Color.Yellow, "Y")
+                End If
+            Next intDigit
+        Next intUnit
+        ShowPassChanges()
+    End Sub
+
+    Private Sub btnSecondPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSecondPass.Click
+        If radTrain.Checked Then
+            SecondPassForm.ShowDialog()
+            Exit Sub
+        End If
+        Dim intCell, intDigits As Integer
+        intPassChanges = 0
+        'an open cell whose row, column and box leave one digit gets that digit
+        For intCell = 0 To 80
+            If CellNumber(intCell) = 0 Or CellNumber(intCell) > 9 Then
+                intDigits = RemoveDigits(123456789, PeerSingles(intCell))
+                If intDigits >= 1 And intDigits <= 9 Then WriteCell(intCell, intDigits, Color.Goldenrod, "G")
+            End If
+        Next intCell
+        ShowPassChanges()
+    End Sub
+
+    Private Sub btnThirdPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnThirdPass.Click
+        If radTrain.Checked Then
+            ThirdPassForm.ShowDialog()
+            Exit Sub
+        End If
+        Dim intCell, intDigits As Integer
+        intPassChanges = 0
+        'each blank cell gets every digit that its row, column and box do not hold
+        For intCell = 0 To 80
+            If CellNumber(intCell) = 0 Then
+                intDigits = RemoveDigits(123456789, PeerSingles(intCell))
+                If intDigits <> 0 Then WriteCell(intCell, intDigits, Color.Aquamarine, "A")
+            End If
+        Next intCell
+        ShowPassChanges()
+    End Sub
+
+    Private Sub btnNinthPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNinthPass.Click
+        If radTrain.Checked Then
+            NinthPassForm.ShowDialog()
+            Exit Sub
+        End If
+        Dim intUnit, intDigit, intLine, intCell, intBoxCells() As Integer
+        Dim strSlots As String, chrSlot As Char, blnSameRow, blnSameCol As Boolean
+        intPassChanges = 0
+        'a digit whose 2 or 3 places in a box lie in one row (column) leaves the rest of that line
+        For intUnit = 18 To 26
+            intBoxCells = UnitCells(intUnit)
+            For intDigit = 1 To 9
+                strSlots = DigitSlots(intUnit, intDigit)
+                If Not UnitHolds(intUnit, intDigit) And (Len(strSlots) = 2 Or Len(strSlots) = 3) Then
+                    blnSameRow = True
+                    blnSameCol = True
+                    For Each chrSlot In strSlots
+                        If Val(chrSlot) \ 3 <> Val(strSlots(0)) \ 3 Then blnSameRow = False
+                        If Val(chrSlot) Mod 3 <> Val(strSlots(0)) Mod 3 Then blnSameCol = False
+                    Next
+                    intLine = -1
+                    If blnSameRow Then intLine = intBoxCells(Val(strSlots(0))) \ 9
+                    If blnSameCol Then intLine = 9 + intBoxCells(Val(strSlots(0))) Mod 9
+                    If intLine >= 0 Then
+                        For Each intCell In UnitCells(intLine)
+                            If Array.IndexOf(intBoxCells, intCell) < 0 Then TakeOut(intCell, CStr(intDigit), Color.Tomato, "T")
+                        Next
+                    End If
+                End If
+            Next intDigit
+        Next intUnit
+        ShowPassChanges()
+    End Sub
+
+    Private Sub btnFourthPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFourthPass.Click
+        If radTrain.Checked Then
+            FourthPassForm.ShowDialog()
+            Exit Sub
+        End If
+        intPassChanges = 0
+        TakeOutMatchingNumbers(2, Color.Violet, "V")      'TWINS
+        ShowPassChanges()
+    End Sub
+
+    Private Sub btnFifthPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFifthPass.Click
+        If radTrain.Checked Then
+            FifthPassForm.ShowDialog()
+            Exit Sub
+        End If
+        intPassChanges = 0
+        TakeOutSingles()
+        ShowPassChanges()
+    End Sub
+
+    Private Sub btnSixthPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSixthPass.Click
+        If radTrain.Checked Then
+            SixthPassForm.ShowDialog()
+            Exit Sub
+        End If
+        intPassChanges = 0
+        TakeOutMatchingNumbers(3, Color.SkyBlue, "SB")    'TRIPLETS
+        ShowPassChanges()
+    End Sub
+
+    Private Sub btnEighthPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEighthPass.Click
+        If radTrain.Checked Then
+            EighthSecretForm.ShowDialog()
+            Exit Sub
+        End If
+        Dim intDigit, intLines, intFirst, intSecond, intSide, intCell, intChanges As Integer
+        Dim strSlots As String, intCorners As New List(Of Integer)
+        intPassChanges = 0
+        'X-WING: intLines 0 pairs two rows and takes the digit out of two columns; 9 the reverse
+        For intDigit = 1 To 9
+            For intLines = 0 To 9 Step 9
+                For intFirst = intLines To intLines + 7
+                    For intSecond = intFirst + 1 To intLines + 8
+                        strSlots = DigitSlots(intFirst, intDigit)
+                        If Len(strSlots) = 2 And strSlots = DigitSlots(intSecond, intDigit) _
+                        And Not UnitHolds(intFirst, intDigit) And Not UnitHolds(intSecond, intDigit) Then
+                            intCorners.Clear()
+                            intChanges = intPassChanges
+                            For Each intSide In New Integer() {9 - intLines + Val(strSlots(0)), 9 - intLines + Val(strSlots(1))}
+                                For Each intCell In UnitCells(intSide)
+                                    If intCell = UnitCells(intFirst)(intSide - 9 + intLines) Or intCell = UnitCells(intSecond)(intSide - 9 + intLines) Then
+                                        intCorners.Add(intCell)
+                                    Else
+                                        TakeOut(intCell, CStr(intDigit), Color.DeepPink, "DP")
+                                    End If
+                                Next
+                            Next
+                            If intPassChanges > intChanges Then
+                                For Each intCell In intCorners
+                                    WriteCell(intCell, CellNumber(intCell), Color.CadetBlue, "CB")
+                                Next
+                            End If
+                        End If
+                    Next intSecond
+                Next intFirst
+            Next intLines
+        Next intDigit
+        ShowPassChanges()
+    End Sub
+
+    Private Sub btnForcedChains_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnForcedChains.Click
+        If radTrain.Checked Then
+            FourthSecretForm.ShowDialog()
+            Exit Sub
+        End If
+        Dim intCell, intTry, intOther As Integer, strPair As String, intTrial(1, 80) As Integer
+        'FORCED CHAINS: try each digit of a 2 digit cell; a cell made the same single both times keeps it
+        For intCell = 0 To 80
+            strPair = CStr(CellNumber(intCell))
+            If Len(strPair) = 2 Then
+                Array.Copy(intJ, intSavedArray, 81)
+                blnTrialOnly = True
+                For intTry = 0 To 1
+                    intJ(intCell \ 9, intCell Mod 9) = Val(strPair(intTry))
+                    Do
+                        intPassChanges = 0
+                        TakeOutSingles()
+                    Loop Until intPassChanges = 0
+                    For intOther = 0 To 80
+                        intTrial(intTry, intOther) = CellNumber(intOther)
+                    Next
+                    Array.Copy(intSavedArray, intJ, 81)
+                Next intTry
+                blnTrialOnly = False
+                intPassChanges = 0
+                For intOther = 0 To 80
+                    If intOther <> intCell And (CellNumber(intOther) = 0 Or CellNumber(intOther) > 9) _
+                    And intTrial(0, intOther) = intTrial(1, intOther) And intTrial(0, intOther) <= 9 And intTrial(0, intOther) >= 1 Then
+                        WriteCell(intOther, intTrial(0, intOther), Color.Pink, "P")
+                    End If
+                Next
+                If intPassChanges > 0 Then Exit For
+            End If
+        Next intCell
+        ShowPassChanges()
+    End Sub
+
+    Private Sub btnTenthPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTenthPass.Click
+        If radTrain.Checked Then
+            TenthPassForm.ShowDialog()
+            Exit Sub
+        End If
+        Dim intUnit, intDigit As Integer, strSlots As String
+        intPassChanges = 0
+        'a digit found in just one candidate number of a row, column or box belongs in that cell
+        For intUnit = 0 To 26
+            For intDigit = 1 To 9
+                strSlots = DigitSlots(intUnit, intDigit)
+                If Len(strSlots) = 1 And Not UnitHolds(intUnit, intDigit) Then
+                    WriteCell(UnitCells(intUnit)(Val(strSlots)), intDigit, Color.RoyalBlue, "RB")
+                End If
+            Next intDigit
+        Next intUnit
+        ShowPassChanges()
+    End Sub
+
+    Private Sub btnSeventhPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeventhPass.Click
+        If radTrain.Checked Then
+            SeventhPassForm.ShowDialog()
+            Exit Sub
+        End If
+        Dim intCell As Integer, strPair As String
+        intPassChanges = 0
+        'guess: the first 2 digit cell keeps one of its digits, drawn at random
+        For intCell = 0 To 80
+            strPair = CStr(CellNumber(intCell))
+            If Len(strPair) = 2 Then
+                WriteCell(intCell, Val(strPair(rnd.Next(0, 2))), Color.Lime, "L")
+                Exit For
+            End If
+        Next intCell
+        ShowPassChanges()
+    End Sub
+
+    ''' <summary>
+    ''' Button 6's rule, also run by button 9's trials: each single digit leaves the candidate
+    ''' numbers of its row, column and box.
+    ''' </summary>
+    Private Sub TakeOutSingles()
+        Dim intCell As Integer
+        For intCell = 0 To 80
+            TakeOut(intCell, PeerSingles(intCell), Color.Orange, "O")
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Buttons 5 and 7: intLength cells of a row, column or box holding the same intLength-digit
+    ''' number take its digits out of the unit's other candidate numbers.
+    ''' </summary>
+    Private Sub TakeOutMatchingNumbers(ByVal intLength As Integer, ByVal objColor As Object, ByVal strCode As String)
+        Dim intUnit, intCell, intOther, intCount, intCells() As Integer
+        For intUnit = 0 To 26
+            intCells = UnitCells(intUnit)
+            For Each intCell In intCells
+                If CellNumber(intCell) > 9 And Len(CStr(CellNumber(intCell))) = intLength Then
+                    intCount = 0
+                    For Each intOther In intCells
+                        If CellNumber(intOther) = CellNumber(intCell) Then intCount += 1
+                    Next
+                    If intCount = intLength Then
+                        For Each intOther In intCells
+                            If CellNumber(intOther) <> CellNumber(intCell) Then TakeOut(intOther, CStr(CellNumber(intCell)), objColor, strCode)
+                        Next
+                    End If
+                End If
+            Next
+        Next intUnit
+    End Sub
+
+    ''' <summary>
+    ''' Takes strDigits out of the cell's candidate number; what is left, one digit or more, is
+    ''' written. A single digit or a blank cell is left as it is.
+    ''' </summary>
+    Private Sub TakeOut(ByVal intCell As Integer, ByVal strDigits As String, ByVal objColor As Object, ByVal strCode As String)
+        Dim intLeft As Integer = RemoveDigits(CellNumber(intCell), strDigits)
+        If CellNumber(intCell) > 9 And intLeft <> 0 And intLeft <> CellNumber(intCell) Then WriteCell(intCell, intLeft, objColor, strCode)
+    End Sub
+
+    Private Function RemoveDigits(ByVal intNumber As Integer, ByVal strDigits As String) As Integer
+        Dim chrDigit As Char, strLeft As String = ""
+        For Each chrDigit In CStr(intNumber)
+            If InStr(strDigits, chrDigit) = 0 Then strLeft &= chrDigit
+        Next
+        Return Val(strLeft)
+    End Function
+
+    ''' <summary>
+    ''' Cells are numbered row * 9 + column, 0 to 80. Units 0-8 are the rows, 9-17 the columns and
+    ''' 18-26 the boxes A to I; a unit's cells come in reading order.
+    ''' </summary>
+    Private Function UnitCells(ByVal intUnit As Integer) As Integer()
+        Dim intSlot As Integer, intCells(8) As Integer
+        For intSlot = 0 To 8
+            If intUnit < 9 Then
+                intCells(intSlot) = intUnit * 9 + intSlot
+            ElseIf intUnit < 18 Then
+                intCells(intSlot) = intSlot * 9 + intUnit - 9
+            Else
+                intCells(intSlot) = (((intUnit - 18) \ 3) * 3 + intSlot \ 3) * 9 + ((intUnit - 18) Mod 3) * 3 + intSlot Mod 3
+            End If
+        Next
+        Return intCells
+    End Function
+
+    Private Function CellNumber(ByVal intCell As Integer) As Integer
+        Return intJ(intCell \ 9, intCell Mod 9)
+    End Function
+
+    Private Function UnitHolds(ByVal intUnit As Integer, ByVal intDigit As Integer) As Boolean
+        Return Array.Exists(UnitCells(intUnit), Function(intCell) CellNumber(intCell) = intDigit)
+    End Function
+
+    ''' <summary>
+    ''' The single digits in the cell's row, column and box, other than the cell itself.
+    ''' </summary>
+    Private Function PeerSingles(ByVal intCell As Integer) As String
+        Dim intUnit, intPeer As Integer, strSingles As String = ""
+        For Each intUnit In New Integer() {intCell \ 9, 9 + intCell Mod 9, 18 + (intCell \ 27) * 3 + (intCell Mod 9) \ 3}
+            For Each intPeer In UnitCells(intUnit)
+                If intPeer <> intCell And CellNumber(intPeer) >= 1 And CellNumber(intPeer) <= 9 Then strSingles &= CellNumber(intPeer)
+            Next
+        Next
+        Return strSingles
+    End Function
+
+    ''' <summary>
+    ''' The slots 0-8 of the unit whose candidate numbers hold the digit, as a string such as "27".
+    ''' </summary>
+    Private Function DigitSlots(ByVal intUnit As Integer, ByVal intDigit As Integer) As String
+        Dim intSlot As Integer, intCells() As Integer = UnitCells(intUnit), strSlots As String = ""
+        For intSlot = 0 To 8
+            If CellNumber(intCells(intSlot)) > 9 And InStr(CStr(CellNumber(intCells(intSlot))), CStr(intDigit)) > 0 Then strSlots &= intSlot
+        Next
+        Return strSlots
+    End Function
+
+    Private Sub WriteCell(ByVal intCell As Integer, ByVal intNumber As Integer, ByVal objColor As Object, ByVal strCode As String)
+        intPassChanges += 1
+        If blnTrialOnly Then
+            intJ(intCell \ 9, intCell Mod 9) = intNumber
+            Exit Sub
+        End If
+        intTestNumbers = intNumber
+        objNewColor = objColor
+        strColorCode = strCode
+        UpdateScreen(intCell + 1)
+    End Sub
+
+    Private Sub ShowPassChanges()
+        txtMessage.Text = "       " & intPassChanges & " cells changed"
+    End Sub
+
+    ''' <summary>
     ''' Turns a cell's text into its number (blank is 0; several digits such as 357 list the cell's
     ''' possible digits) and stores it in the cell's box slot, its grid cell and intTestNumbers.
     ''' </summary>
