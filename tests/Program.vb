@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Runs the main window as the program does: the startup notice and each message box or other
-''' dialog are recorded (type, title and text) and closed by a timer, so a test can check them.
+''' dialog are recorded (type, title, controls' and message text) and closed by a timer, so a test can check them.
 ''' Each test works in its own temporary directory.
 ''' </summary>
 Public MustInherit Class ProgramTest
@@ -24,7 +24,8 @@ Public MustInherit Class ProgramTest
     Private Sub tmrDialogs_Tick(sender As Object, e As EventArgs) Handles tmrDialogs.Tick
         For Each objDialog As Form In Application.OpenForms.Cast(Of Form).ToList()
             If objDialog.Modal Then
-                Dialogs.Add(objDialog.GetType().Name & ": " & objDialog.Text & ": " & String.Join(" ", objDialog.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                Dialogs.Add(objDialog.GetType().Name & ": " & objDialog.Text & ": " & String.Join(" ", objDialog.Controls.Cast(Of Control).Select(Function(c) c.Text)) & ": " &
+                    String.Join(" ", objDialog.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) f.GetValue(objDialog))))
                 objDialog.Close()
             End If
         Next
