@@ -53,11 +53,18 @@ Partial Public Class frmSudoku
                                                             'grouping of text
                 Select Case strColorCode    'Translate from the string code to the actual color
                     ' A code not listed here leaves objNewColor as it was for the previous cell.
-                    ' This list accepts R, the mark set by the solution check. The list in
-                    ' btnRetrievePuzzle_Click does not accept R, but does accept CB, P, Y and T,
-                    ' which this one lacks.
+                    ' This list accepts R, the mark set by the solution check, which the list in
+                    ' btnRetrievePuzzle_Click does not accept.
                     Case "W"
                         objNewColor = White
+                    Case "CB"
+                        objNewColor = CadetBlue
+                    Case "P"
+                        objNewColor = Pink
+                    Case "Y"
+                        objNewColor = Yellow
+                    Case "T"
+                        objNewColor = Tomato
                     Case "DP"
                         objNewColor = DeepPink
                     Case "L"
@@ -289,6 +296,7 @@ Partial Public Class frmSudoku
                     ' below turns those still flagged red again.
                     intTestNumbers = intJ(intRow, intCol)  'Retrieve the number from the screen 
                     objNewColor = White  'Set the color to white
+                    strColorCode = "W"
                     UpdateScreen(intCellLocation) 'Redisplay the screen
                 End If
                 ' The sums build up inside the Do loop. They must be zeroed before the next cell,

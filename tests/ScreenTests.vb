@@ -6,9 +6,11 @@ Public Class ScreenTests
     End Function
 
     <Test> Public Sub SaveScreenThenRetrieveScreenRestoresNumbersAndColours()
-        frm.btnHard.PerformClick()
+        frm.btnLoadPuzzle.PerformClick()
+        frm.btnFirstPass.PerformClick()
         frm.btnThirdPass.PerformClick()
         Dim strBoard = Board(), objColours = Colours()
+        Assert.That(objColours, Does.Contain(Color.Yellow).And.Contain(Color.Aquamarine))
         frm.btnSavePuzzle.PerformClick()
         frm.btnClearPuzzle.PerformClick()
         frm.btnRetrieveScreen.PerformClick()

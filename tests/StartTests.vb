@@ -29,6 +29,11 @@ Public Class StartTests
         StringAssert.Contains("Sorry, the Puzzle Solution is Wrong !!!", frm.txtMessage.Text)
         Assert.That(Cell(4, 4).BackColor, [Is].EqualTo(Color.Red))
         Assert.That(Cell(0, 0).BackColor, [Is].Not.EqualTo(Color.Red))
+        Cell(4, 4).Text = Solution(40)
+        frm.btnCheckSolution.PerformClick()
+        StringAssert.Contains("The Puzzle Solution is Correct !!!", frm.txtMessage.Text)
+        frm.btnSavePuzzle.PerformClick()
+        Assert.That(File.ReadAllLines("SavePuzzle.txt"), Has.No.Member("R"))
     End Sub
 
     <Test> Public Sub ClearPuzzleEmptiesEveryCell()
