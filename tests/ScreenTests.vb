@@ -18,6 +18,11 @@ Public Class ScreenTests
         Assert.That(Colours(), [Is].EqualTo(objColours))
     End Sub
 
+    <Test> Public Sub RetrieveScreenWithoutSavedScreenSaysSo()
+        frm.btnRetrieveScreen.PerformClick()
+        StringAssert.Contains("File was not saved or is corrupted", Dialogs.Last())
+    End Sub
+
     <Test> Public Sub SaveNewPuzzleIsListedAndRetrieved()
         frm.btnHard.PerformClick()
         Dim strBoard = Board()
