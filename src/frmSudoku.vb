@@ -392,6 +392,7 @@ Partial Public Class frmSudoku
             Exit Sub
         End If
         Dim intCell, intTry, intOther As Integer, strPair As String, intTrial(1, 80) As Integer
+        intPassChanges = 0
         'FORCED CHAINS: try each digit of a 2 digit cell; a cell made the same single both times keeps it
         For intCell = 0 To 80
             strPair = CStr(CellNumber(intCell))
