@@ -166,8 +166,8 @@ Partial Public Class frmSudoku
         Next intIndex
         ' This loop overwrites the form-level intRow and intCol. Code that reads them after a
         ' clear sees 9, not a cell position.
-        For intRow = 1 To 8
-            For intCol = 1 To 8
+        For intRow = 0 To 8
+            For intCol = 0 To 8
                 intJ(intRow, intCol) = 0     'set puzzle number to 0
                 intK(intRow, intCol) = 0     'set  puzzle test number to 0
             Next intCol

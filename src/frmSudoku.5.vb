@@ -35,8 +35,9 @@ Partial Public Class frmSudoku
         Try
             ' The second argument turns off byte order mark detection, so the file is read as
             ' UTF-8.
-            Dim objLinesToRead As StreamReader = New StreamReader("SavePuzzle.txt", _
+            Using objLinesToRead As StreamReader = New StreamReader("SavePuzzle.txt", _
                                   False)   'Attach the StreamReader object to the file
+            BlankScreen()   'Empty every cell first, so cells saved empty are empty again
             ' Peek is tested only before each group of three lines, so the loop relies on the line
             ' count being a multiple of three.
             Do While objLinesToRead.Peek() <> -1    'Search for and read until the end of the puzzle file has been reached
@@ -53,8 +54,6 @@ Partial Public Class frmSudoku
                                                             'grouping of text
                 Select Case strColorCode    'Translate from the string code to the actual color
                     ' A code not listed here leaves objNewColor as it was for the previous cell.
-                    ' This list accepts R, the mark set by the solution check, which the list in
-                    ' btnRetrievePuzzle_Click does not accept.
                     Case "W"
                         objNewColor = White
                     Case "CB"
@@ -88,13 +87,13 @@ Partial Public Class frmSudoku
                     Case "R"
                         objNewColor = Red
                 End Select
-                ' Cells stored with 0 are skipped, so they keep whatever number and colour they
+                ' Cells stored with 0 are skipped, so they stay empty and keep the colour they
                 ' currently show.
                 If intTestNumbers <> 0 Then    'Only if there is a number to assign
                     UpdateScreen(intCellLocation)   'Redisplay the puzzle data
                 End If
             Loop
-            objLinesToRead.Close()  'Done restoring the puzzle data to the screen.
+            End Using  'Done restoring the puzzle data to the screen.
         Catch oException As Exception
             MessageBox.Show("File was not saved or is corrupted!!, Restart the puzzle solver and try again")
         End Try     'This try...catch block was used to detect a problem with the file I/O and bad data
@@ -120,9 +119,8 @@ Partial Public Class frmSudoku
             'display an error. 
             MessageBox.Show("Enter a puzzle name", "Missing data", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else    'If a name was entered in the textbox then save the puzzle 
-            ' This changes strPuzzleName itself, so another click before the textbox is left again
-            ' adds a second .txt.
-            strPuzzleName += ".txt"  'Add on the end of the puzzle name .txt to create an extension so that it can be opened as a text file
+            ' This changes strPuzzleName itself, so it is added only when the name lacks it.
+            If Not strPuzzleName.EndsWith(".txt") Then strPuzzleName += ".txt"  'Add on the end of the puzzle name .txt to create an extension so that it can be opened as a text file
             ' True appends, so saving again under the same name adds another 243 lines. A later
             ' restore replays both sets in order, and the last one wins for each cell.
             Dim objLinesToWrite As New StreamWriter(strPuzzleName, True) 'Open the .txt file with the name
@@ -181,16 +179,13 @@ Partial Public Class frmSudoku
         'Retrieve a puzzle selected by the user from the drop down list & restore it to
         'the screen
         Try
-            ' If this throws, strPuzzleName keeps its earlier value, and the check below then uses
-            ' that value.
+            ' If this throws, nothing is opened and the Catch below asks for another selection.
             strPuzzleName = objPuzzleRetrieved.Name.ToString() 'Get the name of the object which is the filename   
-        Catch oException As Exception
-            MessageBox.Show("Try selecting a puzzle again from the drop down list", "Puzzle can't be found", MessageBoxButtons.OK)
-        End Try
         If strPuzzleName <> "" Then   'If it is not empty then
             ' The bare file name is opened relative to the current directory, the same one the
             ' list was built from.
-            Dim objLinesToRead As StreamReader = New StreamReader(strPuzzleName)
+            Using objLinesToRead As StreamReader = New StreamReader(strPuzzleName)
+            BlankScreen()   'Empty every cell first, so the puzzle's empty cells are empty
 
             Do While objLinesToRead.Peek() <> -1  'Retrieve all of the lines from the text file
                 intCellLocation = (objLinesToRead.ReadLine)
@@ -227,13 +222,18 @@ Partial Public Class frmSudoku
                         objNewColor = Coral
                     Case "GY"
                         objNewColor = GreenYellow
+                    Case "R"
+                        objNewColor = Red
                 End Select
                 If intTestNumbers <> 0 Then
                     UpdateScreen(intCellLocation) 'Redisplay the screen
                 End If
             Loop 'Read until the end of the file
-            objLinesToRead.Close()
+            End Using
         End If
+        Catch oException As Exception
+            MessageBox.Show("Try selecting a puzzle again from the drop down list", "Puzzle can't be found", MessageBoxButtons.OK)
+        End Try
     End Sub
     Private Sub btnCheckSolution_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheckSolution.Click
         'To check the puzzle solution if it exists    
@@ -242,6 +242,7 @@ Partial Public Class frmSudoku
         ' check. 99 is the flag and 0 means unflagged. The arrays are new on every click, so flags
         ' never carry over from an earlier check.
         Dim intBoxTotal As Integer = 0, intVertical As Integer = 0, intHorizontal As Integer = 0, _
+        intBoxDigits As Integer = 0, intRowDigits As Integer = 0, intColumnDigits As Integer = 0, _
         intRedCount As Integer = 0, _
         intBoxFindRedError(8, 8) As Integer, _
         intRowFindRedError(8, 8) As Integer, _
@@ -263,12 +264,16 @@ Partial Public Class frmSudoku
                     intBoxTotal += intArray(intArrayElement) 'Sum the box values 
                     intHorizontal += intJ(intRow, intArrayElement) 'Sum the row values 0-8
                     intVertical += intJ(intArrayElement, intCol) 'Sum the column values 0-8
+                    ' Bit n is set once digit n is seen, so a group holding 1 to 9 once each sets 1022.
+                    intBoxDigits = intBoxDigits Or (1 << intArray(intArrayElement))
+                    intRowDigits = intRowDigits Or (1 << intJ(intRow, intArrayElement))
+                    intColumnDigits = intColumnDigits Or (1 << intJ(intArrayElement, intCol))
                     'incorrect values are in the array if added do not equal 45
                     intArrayElement += 1
                 Loop Until intArrayElement > 8
-                ' A group passes when its nine values total 45, the sum of 1 through 9. Only the
-                ' total is compared.
-                If intBoxTotal = 45 Then 'If the values sum to 45 then the solution might be correct,
+                ' A group passes when its nine values total 45, the sum of 1 through 9, and hold
+                ' each digit once.
+                If intBoxTotal = 45 And intBoxDigits = 1022 Then 'If the values sum to 45 then the solution might be correct,
                     'depending on the intHorizontal and intVertical sums
                     'Box values sum to 45
                     intNumberMatch += 0 'Add zero, meaning the sum was correct
@@ -278,13 +283,13 @@ Partial Public Class frmSudoku
                     ' adds 9, once for each of its cells. Only 0 means every check passed.
                     intNumberMatch += 1 'If the value is not 45 then add 1
                 End If
-                If intHorizontal = 45 Then 'Row values sum to 45
+                If intHorizontal = 45 And intRowDigits = 1022 Then 'Row values sum to 45
                     intNumberMatch += 0 'Add zero, meaning the sum was correct
                 Else
                     intRowFindRedError(intRow, intCol) = 99 '99 to recognize as red error
                     intNumberMatch += 1 'If the value is not 45 then add 1
                 End If
-                If intVertical = 45 Then 'Column values sum to 45
+                If intVertical = 45 And intColumnDigits = 1022 Then 'Column values sum to 45
                     intNumberMatch += 0 'Add zero, meaning the sum was correct
                 Else
                     intColumnFindRedError(intRow, intCol) = 99 '99 to recognize as red error
@@ -304,6 +309,9 @@ Partial Public Class frmSudoku
                 intBoxTotal = 0
                 intHorizontal = 0
                 intVertical = 0
+                intBoxDigits = 0
+                intRowDigits = 0
+                intColumnDigits = 0
             Next intCol
         Next intRow
         If intNumberMatch = 0 Then  'if correct, if sum equals all zeros
@@ -675,5 +683,9 @@ Partial Public Class frmSudoku
         ' The flag is cleared after drawing, so red numbers appear only on this printout until
         ' intColorRedFlag is set to 1 again.
         intColorRedFlag = 0
+        objPen.Dispose()    'Release the pen and fonts made for this page
+        For Each objPageFont As Font In {objFont, font18, font15, font14, font13, font12, font10, font10a}
+            objPageFont.Dispose()
+        Next
     End Sub
 End Class

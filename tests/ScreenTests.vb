@@ -7,6 +7,11 @@ Public Class ScreenTests
 
     <Test> Public Sub SaveScreenThenRetrieveScreenRestoresNumbersAndColours()
         frm.btnLoadPuzzle.PerformClick()
+        Dim strGivens = Board()
+        frm.btnSavePuzzle.PerformClick()
+        Type(strGivens.Replace(".", "5"))
+        frm.btnRetrieveScreen.PerformClick()
+        Assert.That(Board(), [Is].EqualTo(strGivens))
         frm.btnFirstPass.PerformClick()
         frm.btnThirdPass.PerformClick()
         Dim strBoard = Board(), objColours = Colours()
@@ -29,9 +34,12 @@ Public Class ScreenTests
         frm.txtNewPuzzle.Focus()
         frm.txtNewPuzzle.Text = "Mine"
         frm.btnSave.Focus()
+        frm.btnRetrievePuzzle.PerformClick()
+        StringAssert.Contains("Puzzle can't be found", Dialogs.Last())
         frm.btnSave.PerformClick()
         Assert.That(File.Exists("Mine.txt"))
         frm.btnClearPuzzle.PerformClick()
+        Type(New String("5"c, 81))
         frm.cboPuzzleNames.DroppedDown = True
         frm.cboPuzzleNames.SelectedIndex = frm.cboPuzzleNames.Items.Cast(Of FileInfo).Select(Function(f) f.Name).ToList().IndexOf("Mine.txt")
         frm.btnRetrievePuzzle.PerformClick()

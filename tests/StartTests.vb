@@ -34,6 +34,9 @@ Public Class StartTests
         StringAssert.Contains("The Puzzle Solution is Correct !!!", frm.txtMessage.Text)
         frm.btnSavePuzzle.PerformClick()
         Assert.That(File.ReadAllLines("SavePuzzle.txt"), Has.No.Member("R"))
+        Type(New String("5"c, 81))  'every row, column and box totals 45
+        frm.btnCheckSolution.PerformClick()
+        StringAssert.Contains("Sorry, the Puzzle Solution is Wrong !!!", frm.txtMessage.Text)
     End Sub
 
     <Test> Public Sub ClearPuzzleEmptiesEveryCell()
