@@ -9,21 +9,20 @@ Partial Public Class frmSudoku
     ''' blanking loop ends only when its count equals it exactly. Zero blanks nothing.
     ''' </summary>
     Private Sub CreatePuzzle(ByVal intNumBlanks)
-        Dim intCount43, intCount98, intCount As Integer
+        Dim intBlankCol, intBlankRow As Integer
         Randomize()
         Dim intTempArray(8) As Integer
-        intCount = 0
         ' intCntrnd is shared state, so it is reset here to give exactly three digit-swap passes.
         intCntrnd = 0
         Do
             intCntrnd += 1
             intCellLocation = 0
             ' rnd.Next excludes its upper bound, so both draws are digits from 1 to 9.
-            intRandom1 = Int(rnd.Next(1, 10))
-            intRandom2 = Int(rnd.Next(1, 10))
+            intRandom1 = rnd.Next(1, 10)
+            intRandom2 = rnd.Next(1, 10)
             ' The second number is drawn again only once, so the two can still match. That pass
             ' then maps the digit onto itself and changes nothing.
-            If intRandom1 = intRandom2 Then intRandom2 = Int(rnd.Next(1, 10))
+            If intRandom1 = intRandom2 Then intRandom2 = rnd.Next(1, 10)
             For intRow = 0 To 8
                 For intCol = 0 To 8
                     ' The cell number is 1-based in row-major order, row*9 + col + 1. For example,
@@ -55,27 +54,27 @@ Partial Public Class frmSudoku
         ' Rows are swapped only inside one band (0-2 here, then 3-5 and 6-8). Each box keeps the
         ' same nine digits, so the grid stays valid. Swapping rows from different bands could put
         ' a digit twice in one box.
-        intRandom1 = Int(rnd.Next(0, 3))
-        intRandom2 = Int(rnd.Next(0, 3))
+        intRandom1 = rnd.Next(0, 3)
+        intRandom2 = rnd.Next(0, 3)
         ' If the redraw still matches, the swap below exchanges a row with itself.
-        If intRandom1 = intRandom2 Then intRandom2 = Int(rnd.Next(0, 3))
+        If intRandom1 = intRandom2 Then intRandom2 = rnd.Next(0, 3)
         ' intTempArray holds the old row so the two rows can be exchanged in place.
         For intCol = 0 To 8
             intTempArray(intCol) = intJ(intRandom1, intCol)
             intJ(intRandom1, intCol) = intJ(intRandom2, intCol)
             intJ(intRandom2, intCol) = intTempArray(intCol)
         Next
-        intRandom1 = Int(rnd.Next(3, 6))
-        intRandom2 = Int(rnd.Next(3, 6))
-        If intRandom1 = intRandom2 Then intRandom2 = Int(rnd.Next(3, 6))
+        intRandom1 = rnd.Next(3, 6)
+        intRandom2 = rnd.Next(3, 6)
+        If intRandom1 = intRandom2 Then intRandom2 = rnd.Next(3, 6)
         For intCol = 0 To 8
             intTempArray(intCol) = intJ(intRandom1, intCol)
             intJ(intRandom1, intCol) = intJ(intRandom2, intCol)
             intJ(intRandom2, intCol) = intTempArray(intCol)
         Next
-        intRandom1 = Int(rnd.Next(6, 9))
-        intRandom2 = Int(rnd.Next(6, 9))
-        If intRandom1 = intRandom2 Then intRandom2 = Int(rnd.Next(6, 9))
+        intRandom1 = rnd.Next(6, 9)
+        intRandom2 = rnd.Next(6, 9)
+        If intRandom1 = intRandom2 Then intRandom2 = rnd.Next(6, 9)
         For intCol = 0 To 8
             intTempArray(intCol) = intJ(intRandom1, intCol)
             intJ(intRandom1, intCol) = intJ(intRandom2, intCol)
@@ -96,26 +95,26 @@ Partial Public Class frmSudoku
 
         ' Columns are swapped only inside one stack of three, for the same reason rows stay inside
         ' their band.
-        intRandom1 = Int(rnd.Next(0, 3))
-        intRandom2 = Int(rnd.Next(0, 3))
-        If intRandom1 = intRandom2 Then intRandom2 = Int(rnd.Next(0, 3))
+        intRandom1 = rnd.Next(0, 3)
+        intRandom2 = rnd.Next(0, 3)
+        If intRandom1 = intRandom2 Then intRandom2 = rnd.Next(0, 3)
         ' intTempArray is indexed by row here, because it holds a whole column.
         For intRow = 0 To 8
             intTempArray(intRow) = intJ(intRow, intRandom1)
             intJ(intRow, intRandom1) = intJ(intRow, intRandom2)
             intJ(intRow, intRandom2) = intTempArray(intRow)
         Next
-        intRandom1 = Int(rnd.Next(3, 6))
-        intRandom2 = Int(rnd.Next(3, 6))
-        If intRandom1 = intRandom2 Then intRandom2 = Int(rnd.Next(3, 6))
+        intRandom1 = rnd.Next(3, 6)
+        intRandom2 = rnd.Next(3, 6)
+        If intRandom1 = intRandom2 Then intRandom2 = rnd.Next(3, 6)
         For intRow = 0 To 8
             intTempArray(intRow) = intJ(intRow, intRandom1)
             intJ(intRow, intRandom1) = intJ(intRow, intRandom2)
             intJ(intRow, intRandom2) = intTempArray(intRow)
         Next
-        intRandom1 = Int(rnd.Next(6, 9))
-        intRandom2 = Int(rnd.Next(6, 9))
-        If intRandom1 = intRandom2 Then intRandom2 = Int(rnd.Next(6, 9))
+        intRandom1 = rnd.Next(6, 9)
+        intRandom2 = rnd.Next(6, 9)
+        If intRandom1 = intRandom2 Then intRandom2 = rnd.Next(6, 9)
         For intRow = 0 To 8
             intTempArray(intRow) = intJ(intRow, intRandom1)
             intJ(intRow, intRandom1) = intJ(intRow, intRandom2)
@@ -136,15 +135,14 @@ Partial Public Class frmSudoku
 
         intCnt = 0
         Do Until intCnt = intNumBlanks
-            ' Draws positions until one whose intJ value is not 0. intCount98 is the row and
-            ' intCount43 the column.
+            ' Draws positions until one whose intJ value is not 0.
             Do
-                intCount43 = Int(rnd.Next(0, 9))
-                intCount98 = Int(rnd.Next(0, 9))
-            Loop While intJ(intCount98, intCount43) = 0
+                intBlankCol = rnd.Next(0, 9)
+                intBlankRow = rnd.Next(0, 9)
+            Loop While intJ(intBlankRow, intBlankCol) = 0
             ' This is the same 1-based row-major number as above. For example, row 4, col 0 gives
             ' cell 37.
-            intCellLocation = intCount98 * 9 + (intCount43 + 1)
+            intCellLocation = intBlankRow * 9 + (intBlankCol + 1)
             objNewColor = White
             strColorCode = "W"
             ' Zero marks the cell as empty for UpdateScreen. The text box itself is cleared on the
