@@ -593,15 +593,11 @@ Partial Public Class frmSudoku
     ByVal e As System.Drawing.Printing.PrintPageEventArgs) _
     Handles prtScreen.PrintPage
         Dim objFont As Font = New Font("Arial", 18)
-        Dim font18 As Font = New Font("Arial", 17)
+        Dim font17 As Font = New Font("Arial", 17)
         Dim font15 As Font = New Font("Arial", 15)
         Dim font14 As Font = New Font("Arial", 14)
         Dim font13 As Font = New Font("Arial", 13)
-        Dim font12 As Font = New Font("Arial", 12)
         Dim font10 As Font = New Font("Arial", 10)
-        Dim font10a As Font = New Font("Arial", 10)
-        Dim fWidth As Single = objFont.GetHeight() + 4
-        Dim fHeight As Single = objFont.GetHeight() + 20
         Dim objPen As New Pen(Color.Black, 3)
         Dim posX As Single
         Dim posY As Single
@@ -617,20 +613,19 @@ Partial Public Class frmSudoku
         e.Graphics.DrawRectangle(objPen, posX + 204, posY + 18, 197, 600)
         e.Graphics.DrawRectangle(objPen, posX + 205, posY + 18, 198, 600)
         'Drawn vertical downward 1/3 of screen lines
-        Dim objBluePen As Pen = Pens.Black
-        e.Graphics.DrawLine(objBluePen, posX + 76, posY + 20, posX + 76, posY + 617)
-        e.Graphics.DrawLine(objBluePen, posX + 138, posY + 20, posX + 138, posY + 617)
-        e.Graphics.DrawLine(objBluePen, posX + 269, posY + 20, posX + 269, posY + 617)
-        e.Graphics.DrawLine(objBluePen, posX + 333, posY + 20, posX + 333, posY + 617)
-        e.Graphics.DrawLine(objBluePen, posX + 466, posY + 20, posX + 466, posY + 617)
-        e.Graphics.DrawLine(objBluePen, posX + 530, posY + 20, posX + 530, posY + 617)
+        e.Graphics.DrawLine(Pens.Black, posX + 76, posY + 20, posX + 76, posY + 617)
+        e.Graphics.DrawLine(Pens.Black, posX + 138, posY + 20, posX + 138, posY + 617)
+        e.Graphics.DrawLine(Pens.Black, posX + 269, posY + 20, posX + 269, posY + 617)
+        e.Graphics.DrawLine(Pens.Black, posX + 333, posY + 20, posX + 333, posY + 617)
+        e.Graphics.DrawLine(Pens.Black, posX + 466, posY + 20, posX + 466, posY + 617)
+        e.Graphics.DrawLine(Pens.Black, posX + 530, posY + 20, posX + 530, posY + 617)
         'Drawn horizontal rightward 1/3 of screen lines
-        e.Graphics.DrawLine(objBluePen, posX + 12, posY + 88, posX + 600, posY + 88)
-        e.Graphics.DrawLine(objBluePen, posX + 12, posY + 154, posX + 600, posY + 154)
-        e.Graphics.DrawLine(objBluePen, posX + 12, posY + 286, posX + 600, posY + 286)
-        e.Graphics.DrawLine(objBluePen, posX + 12, posY + 356, posX + 600, posY + 356)
-        e.Graphics.DrawLine(objBluePen, posX + 12, posY + 488, posX + 600, posY + 488)
-        e.Graphics.DrawLine(objBluePen, posX + 12, posY + 554, posX + 600, posY + 554)
+        e.Graphics.DrawLine(Pens.Black, posX + 12, posY + 88, posX + 600, posY + 88)
+        e.Graphics.DrawLine(Pens.Black, posX + 12, posY + 154, posX + 600, posY + 154)
+        e.Graphics.DrawLine(Pens.Black, posX + 12, posY + 286, posX + 600, posY + 286)
+        e.Graphics.DrawLine(Pens.Black, posX + 12, posY + 356, posX + 600, posY + 356)
+        e.Graphics.DrawLine(Pens.Black, posX + 12, posY + 488, posX + 600, posY + 488)
+        e.Graphics.DrawLine(Pens.Black, posX + 12, posY + 554, posX + 600, posY + 554)
         posX = e.MarginBounds.Left + 36
         posY = e.MarginBounds.Top + 31
         'Begin building the printout page, one page only
@@ -655,7 +650,7 @@ Partial Public Class frmSudoku
                         e.Graphics.DrawString(intTestNumbers, objFont, Brushes.Black, posX, posY)
                     End If
                 ElseIf intTestNumbers > 9 And intTestNumbers < 100 Then
-                    e.Graphics.DrawString(intTestNumbers, font18, Brushes.Black, posX - 8, posY)
+                    e.Graphics.DrawString(intTestNumbers, font17, Brushes.Black, posX - 8, posY)
                 ElseIf intTestNumbers > 99 And intTestNumbers < 1000 Then
                     e.Graphics.DrawString(intTestNumbers, font15, Brushes.Black, posX - 12, posY)
                 ElseIf intTestNumbers > 999 And intTestNumbers < 10000 Then
@@ -684,7 +679,7 @@ Partial Public Class frmSudoku
         ' intColorRedFlag is set to 1 again.
         intColorRedFlag = 0
         objPen.Dispose()    'Release the pen and fonts made for this page
-        For Each objPageFont As Font In {objFont, font18, font15, font14, font13, font12, font10, font10a}
+        For Each objPageFont As Font In {objFont, font17, font15, font14, font13, font10}
             objPageFont.Dispose()
         Next
     End Sub
