@@ -9,12 +9,12 @@ Partial Public Class frmSudoku
 
     'Syntax to create an instance of the forms
 
-    Dim FirstPassForm As New frm1stPass
     ''' <summary>
     ''' These initializers, FirstPassForm through FeatureOffForm, run when frmSudoku is constructed,
     ''' before the body of New. Each pass form is created once per main form, and every use through
     ''' its field reaches that same instance.
     ''' </summary>
+    Dim FirstPassForm As New frm1stPass
     Dim SecondPassForm As New frm2ndPass
     Dim ThirdPassForm As New frm3rdPass
     Dim FourthPassForm As New frm4thPass
@@ -120,7 +120,7 @@ Partial Public Class frmSudoku
     Dim intArrayValue As Integer
     Dim intSum As Integer
 
-    Dim intTestNumbers As Integer           'count of how many numbers have been matched
+    Dim intTestNumbers As Integer           'the number that UpdateScreen writes into a cell
     ''' <summary>
     ''' Typed As Object, this flag accepts any value. A Boolean or number stored here is boxed, and
     ''' comparisons on it depend on run-time conversion.
@@ -130,10 +130,10 @@ Partial Public Class frmSudoku
     Dim objForeColor As Object
     Dim objNewColor As Object
     ''' <summary>
-    ''' This flag is typed As Object as well, so its tests also rely on run-time conversion of
-    ''' whatever value was stored.
+    ''' This is typed As Object as well, so reading its Name relies on run-time binding to the
+    ''' FileInfo stored.
     ''' </summary>
-    Dim objPuzzleRetrieved As Object         'Flag to identify if the puzzle retrieval has been requested.<vbcrlf> if so, skip through the random puzzle code and go directly to the file #1 load,<vbcrlf> else ignore.
+    Dim objPuzzleRetrieved As Object         'the puzzle file selected in cboPuzzleNames, for btnRetrievePuzzle to load
     Dim int1stDigit As Integer          'holds the sum of all digits in each with "3" to 9 correlated to values found in IntCellDigits1
     Dim int2ndDigit As Integer          'holds the sum of all digits in each with "3" to 9 correlated to values found in IntCellDigits1
     Dim int3rdDigit As Integer          'holds the sum of all digits in each with "3" to 9 correlated to values found in IntCellDigits1
